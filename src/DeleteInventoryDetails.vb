@@ -1,0 +1,44 @@
+Public Class DeleteInventoryDetails
+
+  Friend Sub LoadOrders(ByVal ItemID As String)
+
+    ' CInt throws unless ItemID is numeric text.
+    InventoryTableAdapter.FillByItemID(Me.ABSDataSet.Inventory, CInt(ItemID))
+
+  End Sub
+
+  Private Sub InventoryBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Me.Validate()
+    InventoryBindingSource.EndEdit()
+    InventoryTableAdapter.Update(Me.ABSDataSet.Inventory)
+
+  End Sub
+
+  Private Sub DeleteInventoryDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Me.InventoryTableAdapter.Fill(Me.ABSDataSet.Inventory)
+
+  End Sub
+
+  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Try
+      Dim row As System.Data.DataRow
+
+      ' With no current row this throws, and the empty Catch ends the handler silently.
+      row = DirectCast(Me.InventoryBindingSource.Current, System.Data.DataRowView).Row ' get selected row
+
+      InventoryBindingSource.EndEdit()
+
+      ' Delete the row.  The original values are retained.
+      row.Delete()
+
+      ' Saves only this row; other pending changes in the table stay unsaved.
+      InventoryTableAdapter.Update(row)
+
+      MsgBox("Deleted", , "Deleted")
+      Me.Close()
+
+    Catch ex As Exception
+    End Try
+  End Sub
+
+End Class

@@ -1,0 +1,43 @@
+Public Class EditInvoiceDetails
+    Friend Sub LoadOrders(ByVal InvoiceID As String)
+        Me.ABSDataSet.EnforceConstraints = False
+        ' CInt throws unless InvoiceID is numeric.
+        Me.InvoicesTableAdapter.FillByInvoiceID(Me.ABSDataSet.Invoices, CInt(InvoiceID))
+    End Sub
+
+    Private Sub EditInvoiceDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.InvoiceDetailsTableAdapter.Fill(Me.ABSDataSet.InvoiceDetails)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Select Case TaxExemptCheck.CheckState
+            Case CheckState.Checked
+                InvoiceTotalTextBox.Text() = Me.ABSDataSet.InvoiceDetails.Compute("Sum(LineTotal)", "")
+                SubTotalTextBox.Text = InvoiceTotalTextBox.Text
+            Case CheckState.Unchecked
+                Dim TotalWithTax, SubTotal, Tax As Decimal
+                ' The empty filter sums every loaded detail row, and Load fills the whole table.
+                SubTotal = Me.ABSDataSet.InvoiceDetails.Compute("Sum(LineTotal)", "")
+                ' For a 100.00 subtotal, tax is 6.00 and the total 106.00.
+                Tax = CDec(SubTotal * 0.06)
+                TotalWithTax = SubTotal + Tax
+
+                SubTotalTextBox.Text = SubTotal.ToString
+                TaxTextBox.Text = Tax.ToString
+                InvoiceTotalTextBox.Text = TotalWithTax.ToString
+            Case CheckState.Indeterminate
+        End Select
+
+        Me.Validate()
+        ' EndEdit commits pending edits; Update would skip them otherwise.
+        InvoicesBindingSource.EndEdit()
+        InvoiceDetailsBindingSource.EndEdit()
+        ' Invoices are written before their detail rows so parent rows exist first.
+        Me.InvoicesTableAdapter.Update(Me.ABSDataSet.Invoices)
+        Me.InvoiceDetailsTableAdapter.Update(Me.ABSDataSet.InvoiceDetails)
+        Me.ABSDataSet.InvoiceDetails.AcceptChanges()
+        Me.ABSDataSet.Invoices.AcceptChanges()
+        MsgBox("Saved", vbOKOnly, "Saved")
+        Close()
+    End Sub
+End Class

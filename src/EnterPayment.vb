@@ -1,0 +1,16 @@
+Public Class EnterPayment
+
+    Private Sub PaymentsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentsBindingNavigatorSaveItem.Click
+        ' Validate and EndEdit commit the pending text box edits to the row, or Update would miss
+        ' them.
+        Me.Validate()
+        Me.PaymentsBindingSource.EndEdit()
+        Me.PaymentsTableAdapter.Update(Me.ABSDataSet.Payments)
+        MsgBox("Saved", , "Saved")
+        Me.Close()
+    End Sub
+
+    Private Sub EnterPayment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
