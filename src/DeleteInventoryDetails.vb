@@ -15,7 +15,6 @@ Public Class DeleteInventoryDetails
   End Sub
 
   Private Sub DeleteInventoryDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    Me.InventoryTableAdapter.Fill(Me.ABSDataSet.Inventory)
 
   End Sub
 

@@ -19,7 +19,6 @@ Public Class DeleteInvoiceDetails
 
     Private Sub DeleteInvoiceDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.InvoiceDetailsTableAdapter.Fill(Me.ABSDataSet.InvoiceDetails)
-        Me.InvoicesTableAdapter.Fill(Me.ABSDataSet.Invoices)
 
     End Sub
 

@@ -14,11 +14,8 @@ Public Class EditInventoryDetails
 
     End Sub
 
-    'Load the inventory table when the Form Loads
+    'The item that LoadOrders loaded stays when the Form Loads
     Private Sub EditInventoryDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' ClearBeforeFill is set, so this replaces any rows LoadOrders filled before the form was
-        ' shown.
-        Me.InventoryTableAdapter.Fill(Me.ABSDataSet.Inventory)
     End Sub
 
     'Update Button "Save Changes"

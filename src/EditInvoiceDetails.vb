@@ -12,12 +12,13 @@ Public Class EditInvoiceDetails
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Select Case TaxExemptCheck.CheckState
             Case CheckState.Checked
-                InvoiceTotalTextBox.Text() = Me.ABSDataSet.InvoiceDetails.Compute("Sum(LineTotal)", "")
+                InvoiceTotalTextBox.Text() = Me.ABSDataSet.InvoiceDetails.Compute("Sum(LineTotal)", "InvoiceID = " & InvoiceIDTextBox.Text)
                 SubTotalTextBox.Text = InvoiceTotalTextBox.Text
+                TaxTextBox.Text = "0"
             Case CheckState.Unchecked
                 Dim TotalWithTax, SubTotal, Tax As Decimal
-                ' The empty filter sums every loaded detail row, and Load fills the whole table.
-                SubTotal = Me.ABSDataSet.InvoiceDetails.Compute("Sum(LineTotal)", "")
+                ' Only this invoice's lines are summed; Load fills every invoice's lines.
+                SubTotal = Me.ABSDataSet.InvoiceDetails.Compute("Sum(LineTotal)", "InvoiceID = " & InvoiceIDTextBox.Text)
                 ' For a 100.00 subtotal, tax is 6.00 and the total 106.00.
                 Tax = CDec(SubTotal * 0.06)
                 TotalWithTax = SubTotal + Tax

@@ -32,8 +32,6 @@ Public Class MonthlyBilling
         Me.Billing90TableAdapter.Fill(Me.ABSDataSet.Billing90)
         Me.Billing120TableAdapter.Fill(Me.ABSDataSet.Billing120)
         Me.InvoiceDetailsTableAdapter.Fill(Me.ABSDataSet.InvoiceDetails)
-
-        Close()
     End Sub
 
     Private Sub BillingCurrentBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillingCurrentBindingNavigatorSaveItem.Click
