@@ -80,7 +80,33 @@ Namespace ABSDataSetTableAdapters
             Dim command As New SqlClient.SqlCommand(Adapter.SelectCommand.CommandText & filter, Adapter.SelectCommand.Connection)
             command.Parameters.AddRange(parameters)
             If ClearBeforeFill Then table.Clear()
-            Return New SqlClient.SqlDataAdapter(command).Fill(table)
+            ' Mono's DataGridView takes the first row that reaches an empty list it shows for the
+            ' user's new row and loses the rows, so the grids showing the table let go of it while
+            ' it fills, and bind to it again after.
+            Dim grids As List(Of DataGridView) = GridsShowing(table)
+            Dim sources As List(Of Object) = grids.Select(Function(grid) grid.DataSource).ToList()
+            grids.ForEach(Sub(grid) grid.DataSource = Nothing)
+            Dim count As Integer = New SqlClient.SqlDataAdapter(command).Fill(table)
+            For i As Integer = 0 To grids.Count - 1
+                grids(i).DataSource = sources(i)
+            Next
+            Return count
+        End Function
+
+        Private Shared Function GridsShowing(ByVal table As DataTable) As List(Of DataGridView)
+            Dim grids As New List(Of DataGridView)
+            Dim controls As New Stack(Of Control)(Application.OpenForms.Cast(Of Control)())
+            Do While controls.Count > 0
+                Dim control As Control = controls.Pop()
+                For Each child As Control In control.Controls
+                    controls.Push(child)
+                Next
+                Dim grid As DataGridView = TryCast(control, DataGridView)
+                Dim source As BindingSource = If(grid Is Nothing, Nothing, TryCast(grid.DataSource, BindingSource))
+                Dim view As DataView = If(source Is Nothing, Nothing, TryCast(source.List, DataView))
+                If view IsNot Nothing AndAlso view.Table Is table Then grids.Add(grid)
+            Loop
+            Return grids
         End Function
 
         Protected Function UpdateRows(ByVal table As DataTable) As Integer

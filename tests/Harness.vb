@@ -69,6 +69,11 @@ Public Module Screens
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The values of a column in the grid's rows, as bound.</summary>
+    Public Function Column(ByVal grid As DataGridView, ByVal name As String) As List(Of Object)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)(name)).ToList()
+    End Function
+
     ''' <summary>The newest open screen of the type.</summary>
     Public Function Opened(Of T As Form)() As T
         Application.DoEvents()
