@@ -7,8 +7,4 @@ Public Class AddCustomer
         MsgBox("Saved", MsgBoxStyle.OkOnly, "Saved")
         Me.Close()
     End Sub
-
-    Private Sub AddCustomer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.CustomersTableAdapter.Fill(Me.ABSDataSet.Customers)
-    End Sub
 End Class

@@ -10,6 +10,14 @@ Public Class AddInventory
         Me.Close()
     End Sub
 
+    ' Mono's BindingSource.AddNew stays on the current row; move to the new one so the text boxes
+    ' fill it instead of the first item.
+    Private Sub InventoryBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles InventoryBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.InventoryBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.InventoryBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub AddInventory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.InventoryTableAdapter.Fill(Me.ABSDataSet.Inventory)
     End Sub

@@ -47,6 +47,21 @@ Public Class StandIn
     End Sub
 End Class
 
+''' <summary>A test class on its own stand-in; the screens a test opened are closed after it.</summary>
+Public MustInherit Class ScreenTest
+    Implements IClassFixture(Of StandIn), IDisposable
+
+    Protected ReadOnly db As StandIn
+
+    Protected Sub New(ByVal db As StandIn)
+        Me.db = db
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
+
 ''' <summary>Drives the program's screens as a user would: links, buttons, grid clicks, message boxes.</summary>
 Public Module Screens
 
@@ -59,6 +74,21 @@ Public Module Screens
 
     Public Sub Click(ByVal link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types the text into the field, as a user does after clicking into it.</summary>
+    Public Sub Type(ByVal field As Control, ByVal text As String)
+        field.Select()
+        field.Text = text
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the button; focus moves to it, so the field that had it is validated.</summary>
+    Public Sub Press(ByVal button As Control)
+        button.Select()
+        Application.DoEvents()
+        CType(button, IButtonControl).PerformClick()
         Application.DoEvents()
     End Sub
 
