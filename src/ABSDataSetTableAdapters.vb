@@ -195,7 +195,7 @@ Namespace ABSDataSetTableAdapters
         Inherits TableAdapterBase
 
         Public Sub New()
-            MyBase.New(New ABSDataSet.InvoiceDetailsDataTable, "InvoiceID", "ItemID")
+            MyBase.New(New ABSDataSet.InvoiceDetailsDataTable(True), "InvoiceID", "ItemID")
         End Sub
 
         Public Function Fill(ByVal dataTable As ABSDataSet.InvoiceDetailsDataTable) As Integer

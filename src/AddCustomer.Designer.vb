@@ -140,7 +140,7 @@ Partial Class AddCustomer
         '
         'NameTextBox
         '
-        Me.NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Name", True))
         Me.NameTextBox.Location = New System.Drawing.Point(107, 64)
         Me.NameTextBox.Name = "NameTextBox"
         Me.NameTextBox.Size = New System.Drawing.Size(160, 20)
@@ -157,7 +157,7 @@ Partial Class AddCustomer
         '
         'AddressTextBox
         '
-        Me.AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Address", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Address", True))
         Me.AddressTextBox.Location = New System.Drawing.Point(107, 90)
         Me.AddressTextBox.Name = "AddressTextBox"
         Me.AddressTextBox.Size = New System.Drawing.Size(160, 20)
@@ -174,7 +174,7 @@ Partial Class AddCustomer
         '
         'CityTextBox
         '
-        Me.CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "City", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.CityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "City", True))
         Me.CityTextBox.Location = New System.Drawing.Point(107, 116)
         Me.CityTextBox.Name = "CityTextBox"
         Me.CityTextBox.Size = New System.Drawing.Size(160, 20)
@@ -191,7 +191,7 @@ Partial Class AddCustomer
         '
         'StateTextBox
         '
-        Me.StateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "State", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.StateTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "State", True))
         Me.StateTextBox.Location = New System.Drawing.Point(107, 142)
         Me.StateTextBox.Name = "StateTextBox"
         Me.StateTextBox.Size = New System.Drawing.Size(160, 20)
@@ -208,7 +208,7 @@ Partial Class AddCustomer
         '
         'ZipTextBox
         '
-        Me.ZipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Zip", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.ZipTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Zip", True))
         Me.ZipTextBox.Location = New System.Drawing.Point(107, 168)
         Me.ZipTextBox.Name = "ZipTextBox"
         Me.ZipTextBox.Size = New System.Drawing.Size(160, 20)
@@ -225,7 +225,7 @@ Partial Class AddCustomer
         '
         'EmailTextBox
         '
-        Me.EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Email", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Email", True))
         Me.EmailTextBox.Location = New System.Drawing.Point(107, 194)
         Me.EmailTextBox.Name = "EmailTextBox"
         Me.EmailTextBox.Size = New System.Drawing.Size(160, 20)
@@ -242,7 +242,7 @@ Partial Class AddCustomer
         '
         'PhoneTextBox
         '
-        Me.PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Phone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Phone", True))
         Me.PhoneTextBox.Location = New System.Drawing.Point(107, 220)
         Me.PhoneTextBox.Name = "PhoneTextBox"
         Me.PhoneTextBox.Size = New System.Drawing.Size(160, 20)

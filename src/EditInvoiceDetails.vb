@@ -28,6 +28,10 @@ Public Class EditInvoiceDetails
                 InvoiceTotalTextBox.Text = TotalWithTax.ToString
             Case CheckState.Indeterminate
         End Select
+        ' The totals go from the text boxes into the invoice row, which EndEdit does not do under Mono.
+        For Each total As TextBox In New TextBox() {SubTotalTextBox, TaxTextBox, InvoiceTotalTextBox}
+            total.DataBindings("Text").WriteValue()
+        Next
 
         Me.Validate()
         ' EndEdit commits pending edits; Update would skip them otherwise.
