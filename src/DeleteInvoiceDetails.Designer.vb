@@ -190,8 +190,8 @@ Partial Class DeleteInvoiceDetails
         '
         'InvoiceDetailsBindingSource
         '
-        Me.InvoiceDetailsBindingSource.DataMember = "FK_Invoices_InvoiceDetails"
         Me.InvoiceDetailsBindingSource.DataSource = Me.InvoicesBindingSource
+        Me.InvoiceDetailsBindingSource.DataMember = "FK_Invoices_InvoiceDetails"
         '
         'InvoiceDetailsTableAdapter
         '

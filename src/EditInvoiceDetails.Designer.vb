@@ -182,8 +182,8 @@ Partial Class EditInvoiceDetails
         '
         'InvoiceDetailsBindingSource
         '
-        Me.InvoiceDetailsBindingSource.DataMember = "FK_Invoices_InvoiceDetails"
         Me.InvoiceDetailsBindingSource.DataSource = Me.InvoicesBindingSource
+        Me.InvoiceDetailsBindingSource.DataMember = "FK_Invoices_InvoiceDetails"
         '
         'InvoiceDetailsTableAdapter
         '

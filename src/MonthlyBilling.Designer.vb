@@ -539,8 +539,8 @@ Partial Class MonthlyBilling
         '
         'InvoiceDetailsBindingSource
         '
-        Me.InvoiceDetailsBindingSource.DataMember = "BillingCurrent_InvoiceDetails"
         Me.InvoiceDetailsBindingSource.DataSource = Me.BillingCurrentBindingSource
+        Me.InvoiceDetailsBindingSource.DataMember = "BillingCurrent_InvoiceDetails"
         '
         'InvoiceDetailsTableAdapter
         '
@@ -775,8 +775,8 @@ Partial Class MonthlyBilling
         '
         'InvoiceDetailsBindingSource1
         '
-        Me.InvoiceDetailsBindingSource1.DataMember = "Billing30_InvoiceDetails"
         Me.InvoiceDetailsBindingSource1.DataSource = Me.Billing30BindingSource
+        Me.InvoiceDetailsBindingSource1.DataMember = "Billing30_InvoiceDetails"
         '
         'InvoiceDetailsDataGridView1
         '
@@ -1007,8 +1007,8 @@ Partial Class MonthlyBilling
         '
         'InvoiceDetailsBindingSource2
         '
-        Me.InvoiceDetailsBindingSource2.DataMember = "Billing60_InvoiceDetails"
         Me.InvoiceDetailsBindingSource2.DataSource = Me.Billing60BindingSource
+        Me.InvoiceDetailsBindingSource2.DataMember = "Billing60_InvoiceDetails"
         '
         'InvoiceDetailsDataGridView2
         '
@@ -1239,8 +1239,8 @@ Partial Class MonthlyBilling
         '
         'InvoiceDetailsBindingSource3
         '
-        Me.InvoiceDetailsBindingSource3.DataMember = "Billing90_InvoiceDetails"
         Me.InvoiceDetailsBindingSource3.DataSource = Me.Billing90BindingSource
+        Me.InvoiceDetailsBindingSource3.DataMember = "Billing90_InvoiceDetails"
         '
         'InvoiceDetailsDataGridView3
         '
@@ -1471,8 +1471,8 @@ Partial Class MonthlyBilling
         '
         'InvoiceDetailsBindingSource4
         '
-        Me.InvoiceDetailsBindingSource4.DataMember = "Billing120_InvoiceDetails"
         Me.InvoiceDetailsBindingSource4.DataSource = Me.Billing120BindingSource
+        Me.InvoiceDetailsBindingSource4.DataMember = "Billing120_InvoiceDetails"
         '
         'InvoiceDetailsDataGridView4
         '
