@@ -122,15 +122,18 @@ Public Module Screens
                                    box.Close()
                                End Sub
         timer.Start()
-        action()
-        timer.Stop()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
         Application.DoEvents()
         Return text
     End Function
 
     Public Sub CloseAll()
         For Each screen As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            screen.Close()
+            screen.Dispose()
         Next
         Application.DoEvents()
     End Sub
