@@ -41,6 +41,21 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub EditInvoiceSavesTypedLinesWithTaxAndLeavesOtherInvoicesLinesOut()
+        Dim buyer As Integer = Customer()
+        Invoice(buyer, 10, 10D)
+        Dim id As Integer = Invoice(buyer)
+        Click(MainMenu().LinkLabel17)
+        ClickInvoice(Opened(Of AdvancedBusinessSolution.EditInvoice)().InvoicesDataGridView, id)
+        Dim details = Opened(Of AdvancedBusinessSolution.EditInvoiceDetails)()
+        TypeLine(details.InvoiceDetailsDataGridView, CStr(buyer), Nothing, "1", "W-1", "Widget", "each", "2", "10")
+        TypeLine(details.InvoiceDetailsDataGridView, CStr(buyer), Nothing, "2", "G-1", "Gadget", "each", "1", "5")
+        Assert.Equal("Saved", AnswerMessage(Sub() Press(details.Button1)))
+        Assert.Equal({25D, 1.5D, 26.5D}, Totals(id))
+        Assert.Equal(2L, Convert.ToInt64(db.Scalar("SELECT COUNT(*) FROM InvoiceDetails WHERE InvoiceID = @p0", id)))
+    End Sub
+
+    <Fact>
     Public Sub EditInvoiceTaxExemptSavesNoTax()
         Dim buyer As Integer = Customer()
         Invoice(buyer, 7, 100D)
