@@ -2,6 +2,9 @@ Public Class AddCustomer
 
     Private Sub CustomersBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Validate does nothing under Mono and a toolbar button takes no focus, so the box still
+        ' being typed in writes its value here.
+        Me.ActiveControl.DataBindings.Cast(Of Binding)().ToList().ForEach(Sub(typed) typed.WriteValue())
         Me.CustomersBindingSource.EndEdit()
         Me.CustomersTableAdapter.Update(Me.ABSDataSet.Customers)
         MsgBox("Saved", MsgBoxStyle.OkOnly, "Saved")

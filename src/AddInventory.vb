@@ -2,6 +2,9 @@ Public Class AddInventory
 
     Private Sub InventoryBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InventoryBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Validate does nothing under Mono and a toolbar button takes no focus, so the box still
+        ' being typed in writes its value here.
+        Me.ActiveControl.DataBindings.Cast(Of Binding)().ToList().ForEach(Sub(typed) typed.WriteValue())
         ' Commits the row being edited so Update below writes it; otherwise the new item is not
         ' saved.
         Me.InventoryBindingSource.EndEdit()

@@ -4,6 +4,9 @@ Public Class EnterPayment
         ' Validate and EndEdit commit the pending text box edits to the row, or Update would miss
         ' them.
         Me.Validate()
+        ' Validate does nothing under Mono and a toolbar button takes no focus, so the box still
+        ' being typed in writes its value here.
+        Me.ActiveControl.DataBindings.Cast(Of Binding)().ToList().ForEach(Sub(typed) typed.WriteValue())
         Me.PaymentsBindingSource.EndEdit()
         Me.PaymentsTableAdapter.Update(Me.ABSDataSet.Payments)
         MsgBox("Saved", , "Saved")

@@ -36,6 +36,9 @@ Public Class MonthlyBilling
 
     Private Sub BillingCurrentBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillingCurrentBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Validate does nothing under Mono and a toolbar button takes no focus, so the box still
+        ' being typed in writes its value here.
+        Me.ActiveControl.DataBindings.Cast(Of Binding)().ToList().ForEach(Sub(typed) typed.WriteValue())
         Me.BillingCurrentBindingSource.EndEdit()
         ' Only BillingCurrent is written back; edits to invoice detail rows are not saved here.
         Me.BillingCurrentTableAdapter.Update(Me.ABSDataSet.BillingCurrent)

@@ -33,7 +33,6 @@ Public Class InventoryTests
         Type(screen.InStockComboBox, "7")
         Type(screen.UnitsTextBox, "each")
         Type(screen.PriceComboBox, "4.25")
-        screen.ItemNumberTextBox.Select()
         Assert.Equal("Saved", AnswerMessage(Sub() screen.InventoryBindingNavigatorSaveItem.PerformClick()))
         Assert.True(screen.IsDisposed)
         Dim row As DataRow = db.Query("SELECT Description, InStock, Units, Price FROM Inventory WHERE ItemNumber = @p0", "A-1").Rows(0)

@@ -32,7 +32,6 @@ Public Class MonthlyBillingTests
         Assert.Equal(ids.OrderBy(Function(id) id), billed.Rows.Cast(Of DataRow)().Select(Function(r) Convert.ToInt32(r(0))).OrderBy(Function(id) id))
 
         Type(screen.NameTextBox, "Renamed")
-        screen.CityTextBox.Select()
         screen.BillingCurrentBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("Renamed", db.Scalar("SELECT Name FROM BillingCurrent WHERE InvoiceID = @p0", ids(0)))
     End Sub
