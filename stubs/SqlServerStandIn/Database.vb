@@ -1,9 +1,5 @@
 ' A small SQL Server stand-in for this machine (SQL Server can't be had here), not a real SQL Server.
 ' This part runs the T-SQL it is sent on SQLite, rewriting only what SQLite spells differently.
-Imports System.Globalization
-Imports System.Text
-Imports System.Text.RegularExpressions
-Imports Microsoft.Data.Sqlite
 
 ' What one statement gave back: rows (Columns set) or a count of changed rows.
 Public Class StatementResult

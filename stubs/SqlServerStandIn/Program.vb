@@ -2,10 +2,6 @@
 ' It listens on 127.0.0.1, speaks enough of the TDS protocol for System.Data.SqlClient and keeps the
 ' data in a SQLite file.
 ' Usage: dotnet SqlServerStandIn.dll <database file> [port]   (port 1433 by default, 0 for a free one)
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Module Program
 

@@ -1,10 +1,6 @@
 ' A small SQL Server stand-in for this machine (SQL Server can't be had here), not a real SQL Server.
 ' This part speaks TDS 7.x (MS-TDS) with one client: pre-login without encryption, SQL login,
 ' SQL batches and RPC calls, answered with result sets, row counts and errors.
-Imports System.Globalization
-Imports System.IO
-Imports System.Net.Sockets
-Imports System.Text
 
 Public Class TdsSession
 
