@@ -138,6 +138,8 @@ Partial Class DeleteInventory
         '
         Me.SearchToolStripTextBox.Name = "SearchToolStripTextBox"
         Me.SearchToolStripTextBox.Size = New System.Drawing.Size(100, 21)
+        ' Mono sizes a ToolStripTextBox to its text, not its Size; the hosted box keeps the designed width.
+        Me.SearchToolStripTextBox.TextBox.MinimumSize = Me.SearchToolStripTextBox.Size
         '
         'FillByitemnumbersearchToolStripButton
         '

@@ -10,6 +10,7 @@ Public Class InventoryTests
     End Sub
 
     Private Function Search(ByVal grid As DataGridView, ByVal box As ToolStripTextBox, ByVal button As ToolStripButton, ByVal number As String) As List(Of Object)
+        Assert.InRange(box.TextBox.Width, 100, Integer.MaxValue) ' the designed width, so a typed number can be read
         box.Text = number
         button.PerformClick()
         Application.DoEvents()
