@@ -26,8 +26,9 @@ Public Class DeleteInventory
     Private Sub InventoryDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InventoryDataGridView.CellContentClick
         ' Defining/declaring all local variables and objects needed
         Dim row_being_read As ABSDataSet.InventoryRow
-        ' Current follows the grid's current row, which the click has just selected.
-        Dim view_row As DataRowView = InventoryBindingSource.Current
+        ' Takes the clicked row; a click on a column header or on the new row picks no item.
+        If e.RowIndex < 0 OrElse InventoryDataGridView.Rows(e.RowIndex).IsNewRow Then Return
+        Dim view_row As DataRowView = InventoryDataGridView.Rows(e.RowIndex).DataBoundItem
         row_being_read = view_row.Row
         Dim delete_inventory_box As New DeleteInventoryDetails
 

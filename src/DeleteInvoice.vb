@@ -9,8 +9,9 @@ Public Class DeleteInvoice
 
   Private Sub InvoicesDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoicesDataGridView.CellContentClick
 
-    ' Takes the binding source's current row, not e.RowIndex, and fails when the grid is empty.
-    Dim CurrentRowView As DataRowView = Me.InvoicesBindingSource.Current
+    ' Takes the clicked row; a click on a column header or on the new row picks no invoice.
+    If e.RowIndex < 0 OrElse InvoicesDataGridView.Rows(e.RowIndex).IsNewRow Then Return
+    Dim CurrentRowView As DataRowView = InvoicesDataGridView.Rows(e.RowIndex).DataBoundItem
     Dim CurrentRow As ABSDataSet.InvoicesRow = CurrentRowView.Row
 
     Dim DeleteInvoiceDetails As DeleteInvoiceDetails

@@ -24,8 +24,9 @@ Public Class EditInventoryItem
     End Sub
 
     Private Sub InventoryDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InventoryDataGridView.CellContentClick
-        ' Current follows the clicked row because the grid is bound to this binding source.
-        Dim CurrentDeptRow As Data.DataRowView = Me.InventoryBindingSource.Current
+        ' Takes the clicked row; a click on a column header or on the new row picks no item.
+        If e.RowIndex < 0 OrElse InventoryDataGridView.Rows(e.RowIndex).IsNewRow Then Return
+        Dim CurrentDeptRow As Data.DataRowView = InventoryDataGridView.Rows(e.RowIndex).DataBoundItem
         Dim CurrentDept As ABSDataSet.InventoryRow = CurrentDeptRow.Row
         Dim SelectedRecord As EditInventoryDetails = New EditInventoryDetails
         ' The detail window is keyed by ItemID, the grid's read-only column.

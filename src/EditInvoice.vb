@@ -19,7 +19,9 @@ Public Class EditInvoice
     End Sub
 
     Private Sub InvoicesDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InvoicesDataGridView.CellContentClick
-        Dim Selected As DataRowView = CType(InvoicesBindingSource.Current, DataRowView)
+        ' Takes the clicked row; a click on a column header or on the new row picks no invoice.
+        If e.RowIndex < 0 OrElse InvoicesDataGridView.Rows(e.RowIndex).IsNewRow Then Return
+        Dim Selected As DataRowView = CType(InvoicesDataGridView.Rows(e.RowIndex).DataBoundItem, DataRowView)
         Dim SelectedInvoice As ABSDataSet.InvoicesRow = CType(Selected.Row, ABSDataSet.InvoicesRow)
 
         Dim EditInvoiceDetailsObject As New EditInvoiceDetails
