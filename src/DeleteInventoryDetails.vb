@@ -22,7 +22,7 @@ Public Class DeleteInventoryDetails
     Try
       Dim row As System.Data.DataRow
 
-      ' With no current row this throws, and the empty Catch ends the handler silently.
+      ' With no current row this throws, and the Catch says why.
       row = DirectCast(Me.InventoryBindingSource.Current, System.Data.DataRowView).Row ' get selected row
 
       InventoryBindingSource.EndEdit()
@@ -37,6 +37,9 @@ Public Class DeleteInventoryDetails
       Me.Close()
 
     Catch ex As Exception
+      ' The delete failed: say why, and the item is no longer marked deleted.
+      MsgBox(ex.Message)
+      Me.ABSDataSet.Inventory.RejectChanges()
     End Try
   End Sub
 

@@ -33,7 +33,10 @@ Public Class DeleteInvoiceDetails
             MsgBox("Deleted", MsgBoxStyle.OkOnly, "Deleted")
             Me.Close()
         Catch ex As Exception
-
+            ' The delete failed: say why, and the invoice and its lines are no longer marked deleted and show again.
+            MsgBox(ex.Message)
+            Me.ABSDataSet.RejectChanges()
+            InvoicesBindingSource.ResetBindings(False)
         End Try
     End Sub
 End Class

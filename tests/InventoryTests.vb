@@ -69,6 +69,16 @@ Public Class InventoryTests
         Assert.Equal("Deleted", AnswerMessage(Sub() Press(details.Button1)))
         Assert.Equal(0L, Convert.ToInt64(db.Scalar("SELECT COUNT(*) FROM Inventory WHERE ItemNumber = @p0", "D-2")))
         Assert.Equal("Kept", db.Scalar("SELECT Description FROM Inventory WHERE ItemNumber = @p0", "D-1"))
+        ' A delete the database does not carry out, as when the item is already gone, says why and takes the item back, so pressing again tries again.
+        Click(MainMenu().LinkLabel10)
+        list = Opened(Of AdvancedBusinessSolution.DeleteInventory)()
+        Search(list.InventoryDataGridView, list.SearchToolStripTextBox, list.FillByitemnumbersearchToolStripButton, "D-1")
+        ClickCell(list.InventoryDataGridView, 0, 1)
+        details = Opened(Of AdvancedBusinessSolution.DeleteInventoryDetails)()
+        db.Query("DELETE FROM Inventory WHERE ItemNumber = @p0", "D-1")
+        Assert.Contains("Concurrency", AnswerMessage(Sub() Press(details.Button1)))
+        Assert.False(details.IsDisposed)
+        Assert.Contains("Concurrency", AnswerMessage(Sub() Press(details.Button1)))
     End Sub
 
     <Fact>

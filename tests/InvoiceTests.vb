@@ -74,12 +74,21 @@ Public Class InvoiceTests
         Dim kept As Integer = Invoice(buyer, 1, 1D)
         Dim removed As Integer = Invoice(buyer, 2, 2D, 3, 3D)
         Click(MainMenu().LinkLabel18)
-        ClickInvoice(Opened(Of AdvancedBusinessSolution.DeleteInvoice)().InvoicesDataGridView, removed)
+        Dim list As DataGridView = Opened(Of AdvancedBusinessSolution.DeleteInvoice)().InvoicesDataGridView
+        ClickInvoice(list, removed)
         Dim details = Opened(Of AdvancedBusinessSolution.DeleteInvoiceDetails)()
         Assert.Equal(CStr(removed), details.InvoiceIDTextBox.Text)
         Assert.Equal("Deleted", AnswerMessage(Sub() Press(details.Button1)))
         Assert.Equal(0L, Convert.ToInt64(db.Scalar("SELECT COUNT(*) FROM Invoices WHERE InvoiceID = @p0", removed)))
         Assert.Equal(0L, Convert.ToInt64(db.Scalar("SELECT COUNT(*) FROM InvoiceDetails WHERE InvoiceID = @p0", removed)))
         Assert.Equal(1L, Convert.ToInt64(db.Scalar("SELECT COUNT(*) FROM InvoiceDetails WHERE InvoiceID = @p0", kept)))
+        ' A delete the database does not carry out, as when the invoice is already gone, says why and takes the invoice and its lines back, so pressing again tries again.
+        ClickInvoice(list, kept)
+        details = Opened(Of AdvancedBusinessSolution.DeleteInvoiceDetails)()
+        db.Query("DELETE FROM Invoices WHERE InvoiceID = @p0", kept)
+        Assert.Contains("Concurrency", AnswerMessage(Sub() Press(details.Button1)))
+        Assert.False(details.IsDisposed)
+        Assert.Equal(1, Column(details.InvoiceDetailsDataGridView, "ItemID").Count)
+        Assert.Contains("Concurrency", AnswerMessage(Sub() Press(details.Button1)))
     End Sub
 End Class
