@@ -33,7 +33,7 @@ Public Class DeleteInventory
         Dim delete_inventory_box As New DeleteInventoryDetails
 
         'Opening the selected item in the delete details window
-        delete_inventory_box.LoadOrders(row_being_read.ItemID)
+        delete_inventory_box.LoadItem(row_being_read.ItemID)
         delete_inventory_box.Show()
         ' Show returns at once, so this form closes while the details window stays open.
         Me.Close()

@@ -1,6 +1,6 @@
 Public Class DeleteInventoryDetails
 
-  Friend Sub LoadOrders(ByVal ItemID As String)
+  Friend Sub LoadItem(ByVal ItemID As String)
 
     ' CInt throws unless ItemID is numeric text.
     InventoryTableAdapter.FillByItemID(Me.ABSDataSet.Inventory, CInt(ItemID))

@@ -16,7 +16,7 @@ Public Class DeleteInvoice
 
     Dim DeleteInvoiceDetails As DeleteInvoiceDetails
     DeleteInvoiceDetails = New DeleteInvoiceDetails
-    DeleteInvoiceDetails.LoadOrders(CStr(CurrentRow.InvoiceID))
+    DeleteInvoiceDetails.LoadInvoice(CStr(CurrentRow.InvoiceID))
     DeleteInvoiceDetails.Show()
   End Sub
 End Class

@@ -2,7 +2,7 @@ Imports AdvancedBusinessSolution.ABSDataSet
 Public Class DeleteInvoiceDetails
 
 
-    Friend Sub LoadOrders(ByVal InvoiceID As String)
+    Friend Sub LoadInvoice(ByVal InvoiceID As String)
         ' Turned off so clearing and refilling Invoices does not fail against the InvoiceDetails
         ' child rows already loaded.
         ABSDataSet.EnforceConstraints = False

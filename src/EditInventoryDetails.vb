@@ -1,6 +1,6 @@
 Public Class EditInventoryDetails
     'Load Inventory Item Details and bind them to the form controls
-    Friend Sub LoadOrders(ByVal ItemID As String)
+    Friend Sub LoadItem(ByVal ItemID As String)
         Me.ABSDataSet.EnforceConstraints = False
         ' CInt throws if ItemID is not numeric.
         Me.InventoryTableAdapter.FillByItemID(Me.ABSDataSet.Inventory, CInt(ItemID))
@@ -14,7 +14,7 @@ Public Class EditInventoryDetails
 
     End Sub
 
-    'The item that LoadOrders loaded stays when the Form Loads
+    'The item that LoadItem loaded stays when the Form Loads
     Private Sub EditInventoryDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 

@@ -26,11 +26,11 @@ Public Class EditInventoryItem
     Private Sub InventoryDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles InventoryDataGridView.CellContentClick
         ' Takes the clicked row; a click on a column header or on the new row picks no item.
         If e.RowIndex < 0 OrElse InventoryDataGridView.Rows(e.RowIndex).IsNewRow Then Return
-        Dim CurrentDeptRow As Data.DataRowView = InventoryDataGridView.Rows(e.RowIndex).DataBoundItem
-        Dim CurrentDept As ABSDataSet.InventoryRow = CurrentDeptRow.Row
+        Dim CurrentItemView As Data.DataRowView = InventoryDataGridView.Rows(e.RowIndex).DataBoundItem
+        Dim CurrentItem As ABSDataSet.InventoryRow = CurrentItemView.Row
         Dim SelectedRecord As EditInventoryDetails = New EditInventoryDetails
         ' The detail window is keyed by ItemID, the grid's read-only column.
-        SelectedRecord.LoadOrders(CurrentDept.ItemID)
+        SelectedRecord.LoadItem(CurrentItem.ItemID)
         SelectedRecord.Show()
         Me.Close()
     End Sub

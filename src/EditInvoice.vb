@@ -25,7 +25,7 @@ Public Class EditInvoice
         Dim SelectedInvoice As ABSDataSet.InvoicesRow = CType(Selected.Row, ABSDataSet.InvoicesRow)
 
         Dim EditInvoiceDetailsObject As New EditInvoiceDetails
-        EditInvoiceDetailsObject.LoadOrders(CStr(SelectedInvoice.InvoiceID))
+        EditInvoiceDetailsObject.LoadInvoice(CStr(SelectedInvoice.InvoiceID))
         EditInvoiceDetailsObject.Show()
         Me.Close()
 

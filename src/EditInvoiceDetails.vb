@@ -1,5 +1,5 @@
 Public Class EditInvoiceDetails
-    Friend Sub LoadOrders(ByVal InvoiceID As String)
+    Friend Sub LoadInvoice(ByVal InvoiceID As String)
         Me.ABSDataSet.EnforceConstraints = False
         ' CInt throws unless InvoiceID is numeric.
         Me.InvoicesTableAdapter.FillByInvoiceID(Me.ABSDataSet.Invoices, CInt(InvoiceID))

@@ -15,7 +15,7 @@ Public Class MainCustomerMenu
         Me.InvoicesTableAdapter.Update(Me.ABSDataSet.Invoices)
 
         Dim details As New EditInvoiceDetails
-        details.LoadOrders(CStr(newRow.InvoiceID))
+        details.LoadInvoice(CStr(newRow.InvoiceID))
         details.Show()
 
     End Sub
